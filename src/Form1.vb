@@ -35,7 +35,7 @@ Public Class Form1
         ' EnableSsl makes SmtpClient upgrade the connection with STARTTLS, which port 587 expects.
         smtp.EnableSsl = True
         smtp.Port = 587
-        smtp.Host = "smtp.office365.com"
+        smtp.Host = My.Settings.smtphost
         tofield = My.Settings.ReqUser
         email.From = New MailAddress(My.Settings.ReqEmail)
         smtp.Credentials = New Net.NetworkCredential(tofield, reqpass.Text)

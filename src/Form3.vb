@@ -42,7 +42,7 @@ Public Class Form3
 
     ''' <summary>
     ''' Closing writes nothing to My.Settings, so edits since the last Save Settings click are
-    ''' dropped; the request screen is shown either way.
+    ''' dropped; the main window (Form2) is shown either way.
     ''' </summary>
     Private Sub Form3_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
         Me.Hide()
