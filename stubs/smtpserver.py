@@ -15,21 +15,25 @@ import subprocess
 import sys
 import tempfile
 import time
+import warnings
 
 from aiosmtpd.controller import Controller
 from aiosmtpd.smtp import AuthResult
+
+# TLS 1.0, which Mono needs, and aiosmtpd's own use of Session.login_data warn at every start and sign-in.
+warnings.simplefilter("ignore", DeprecationWarning)
 
 user, password, folder = sys.argv[1:4]
 os.makedirs(folder, exist_ok=True)
 certfolder = tempfile.mkdtemp()
 cert, key = os.path.join(certfolder, "cert.pem"), os.path.join(certfolder, "key.pem")
+# Mono's store files certificates by subject and keeps the first of a subject: a new subject at
+# every start lets the new certificate in at once.
 subprocess.run(["openssl", "req", "-x509", "-newkey", "rsa:2048", "-nodes", "-days", "1",
                 "-subj", "/CN=localhost/O=HRReq stand-in %d" % time.time_ns(), "-addext", "subjectAltName=DNS:localhost",
                 "-keyout", key, "-out", cert], check=True, capture_output=True)
 subprocess.run(["cert-sync", "--user", cert], check=True, capture_output=True)
 
-# Mono's store files certificates by subject and keeps the first of a subject: a new subject at
-# every start lets the new certificate in at once.
 # Mono's SmtpClient offers TLS 1.0 only after STARTTLS, which OpenSSL 3 refuses by default.
 context = ssl.SSLContext(ssl.PROTOCOL_TLS_SERVER)
 context.minimum_version = ssl.TLSVersion.TLSv1
