@@ -39,9 +39,14 @@ Public Class Form1
         tofield = My.Settings.ReqUser
         email.From = New MailAddress(My.Settings.ReqEmail)
         smtp.Credentials = New Net.NetworkCredential(tofield, reqpass.Text)
-        ' If Send throws, nothing below runs: no confirmation appears, the password stays entered
-        ' and the form stays open for a retry.
-        smtp.Send(email)
+        ' If Send fails, the error is shown and nothing below runs: no confirmation appears, the
+        ' password stays entered and the form stays open for a retry.
+        Try
+            smtp.Send(email)
+        Catch ex As SmtpException
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Error")
+            Exit Sub
+        End Try
         MsgBox("Request change emails have been dispatched.", , "Confirmation")
         reqpass.Text = ""
         Me.Hide()

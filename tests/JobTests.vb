@@ -107,8 +107,7 @@ Public Class JobTests
 
             form.Show()
             form.reqpass.Text = "wrong"
-            Dim failure = Assert.Throws(Of Reflection.TargetInvocationException)(Sub() ClickSend(form))
-            Assert.IsType(Of Net.Mail.SmtpException)(failure.InnerException)
+            Assert.Equal({"Error"}, ClickSend(form))
             Assert.Equal("wrong", form.reqpass.Text)
             Assert.True(form.Visible)
             Assert.Single(Directory.GetFiles(folder))
