@@ -20,7 +20,7 @@ import warnings
 from aiosmtpd.controller import Controller
 from aiosmtpd.smtp import AuthResult
 
-# TLS 1.0, which Mono needs, and aiosmtpd's own use of Session.login_data warn at every start and sign-in.
+# TLS 1.0, which Mono needs, warns at every start.
 warnings.simplefilter("ignore", DeprecationWarning)
 
 user, password, folder = sys.argv[1:4]
