@@ -6,7 +6,6 @@ Public Class Form1
     Private mail As MailAddress
     Private intro As String
     Private outro As String
-    Private tofield As String
 
     Private Sub sendbutton_Click(sender As Object, e As EventArgs) Handles sendbutton.Click
         intro = "An Harborline Manager/Director has initiated a personnel change request. Below you will find the information changes requested."
@@ -36,9 +35,8 @@ Public Class Form1
         smtp.EnableSsl = True
         smtp.Port = 587
         smtp.Host = My.Settings.smtphost
-        tofield = My.Settings.ReqUser
         email.From = New MailAddress(My.Settings.ReqEmail)
-        smtp.Credentials = New Net.NetworkCredential(tofield, reqpass.Text)
+        smtp.Credentials = New Net.NetworkCredential(My.Settings.ReqUser, reqpass.Text)
         ' If Send fails, the error is shown and nothing below runs: no confirmation appears, the
         ' password stays entered and the form stays open for a retry.
         Try
